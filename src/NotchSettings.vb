@@ -1,0 +1,170 @@
+''' <summary>
+''' Four timers hand control to one another: TimerMag and TimerSpeed swing Form1 right, then
+''' TimerTimerBack2 and TimerBack1 swing it back left.
+''' </summary>
+Public Class NotchSettings
+
+
+    Private mag As Integer
+    Private mag2 As Integer
+    Private StartPoint As New Point
+    Private t As Integer
+
+    Private Sub NotchSettings_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' TrackBar.Value throws if Form1 is outside 50-320 wide or 20-80 high.
+        TrackBarWidth.Value = Form1.Width
+        TrackBarHeight.Value = Form1.Height
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        ' End stops the process at once, so no Closing handlers run.
+        ShellExecute(0, "open", "https://space.bilibili.com/100000001", 1, 1, 0)
+        End
+    End Sub
+
+    Private Sub TrackBarWidth_Scroll_1(sender As Object, e As EventArgs) Handles TrackBarWidth.Scroll
+        ' Form and picture get the same width so the image fills the bar; then the bar is
+        ' recentred.
+        Form1.Width = Val(TrackBarWidth.Value)
+        Form1.PictureBox1.Width = Val(TrackBarWidth.Value)
+        ResizeForm()
+    End Sub
+
+    Private Sub TrackBarHeight_Scroll_1(sender As Object, e As EventArgs) Handles TrackBarHeight.Scroll
+        Form1.Height = Val(TrackBarHeight.Value)
+        Form1.PictureBox1.Height = Val(TrackBarHeight.Value)
+        ResizeForm()
+    End Sub
+
+    Private Sub Label2_Click(sender As Object, e As EventArgs) Handles Label2.Click
+        ShellExecute(0, "open", "https://www.evmevio.com", 1, 1, 0)
+    End Sub
+
+    Private Function ResizeForm()
+
+        Dim centerPoint As Point
+        ' Centres on the primary monitor only. For example, 1920 wide with a 177 bar gives 960 -
+        ' 88.5, rounded to 872.
+        centerPoint.X = SystemInformation.PrimaryMonitorSize.Width / 2 - Form1.Width / 2
+        centerPoint.Y = 0
+        Form1.Location = centerPoint
+    End Function
+
+    Private Sub TrackBarMagnitude_Scroll(sender As Object, e As EventArgs) Handles TrackBarMagnitude.Scroll
+        mag = 0
+        t = 0
+        ' Zero starts nothing, but it does not stop timers already running.
+        If Val(TrackBarMagnitude.Value) <> 0 Then
+            TimerMag.Enabled = True
+        End If
+    End Sub
+
+    Private Sub TimerMag_Tick(sender As Object, e As EventArgs) Handles TimerMag.Tick
+
+        ' Widens the bar by Speed pixels per tick for Magnitude ticks. Speed 3 with magnitude 10
+        ' adds 30 px over about 100 ms.
+        If t < Val(TrackBarMagnitude.Value) Then
+
+            t = t + 1
+            Form1.Width = Form1.Width + Val(TrackBarSpeed.Value)
+            Form1.PictureBox1.Width = Form1.PictureBox1.Width + Val(TrackBarSpeed.Value)
+        Else
+            TimerMag.Enabled = False
+            TimerSpeed.Enabled = True
+            t = 0
+        End If
+    End Sub
+
+    Private Sub TimerSpeed_Tick(sender As Object, e As EventArgs) Handles TimerSpeed.Tick
+
+        mag2 = mag2 + Val(TrackBarSpeed.Value)
+        t = t + 1
+        ' Once past the primary monitor's right edge, restore the slider width and start moving
+        ' left.
+        If StartPoint.X > SystemInformation.PrimaryMonitorSize.Width Then
+
+            TimerSpeed.Enabled = False
+            TimerMag.Enabled = False
+            mag2 = StartPoint.X
+            TimerTimerBack2.Enabled = True
+            t = 0
+            Form1.Width = Val(TrackBarWidth.Value)
+            Form1.PictureBox1.Width = Val(TrackBarWidth.Value)
+
+        End If
+
+
+        If t < Val(TrackBarMagnitude.Value) Then
+
+            Form1.Width = Form1.Width - Val(TrackBarSpeed.Value) * 1.01
+            Form1.PictureBox1.Width = Form1.PictureBox1.Width - Val(TrackBarSpeed.Value)
+
+            StartPoint.X = Val(mag2)
+
+            StartPoint.Y = 0
+            Form1.Location = StartPoint
+
+        Else
+            TimerMag.Enabled = True
+            TimerSpeed.Enabled = False
+            mag2 = StartPoint.X
+            t = 0
+
+        End If
+    End Sub
+
+    Private Sub TimerBack1_Tick(sender As Object, e As EventArgs) Handles TimerBack1.Tick
+
+        If t < Val(TrackBarMagnitude.Value) Then
+
+            t = t + 1
+
+            Form1.Width = Form1.Width - Val(TrackBarSpeed.Value)
+
+            Form1.PictureBox1.Width = Form1.PictureBox1.Width - Val(TrackBarSpeed.Value)
+        Else
+            TimerBack1.Enabled = False
+            TimerTimerBack2.Enabled = True
+            t = 0
+
+        End If
+    End Sub
+
+    Private Sub TimerTimerBack2_Tick(sender As Object, e As EventArgs) Handles TimerTimerBack2.Tick
+        mag2 = mag2 - Val(TrackBarSpeed.Value)
+
+        t = t + 1
+
+
+        ' Once left of the screen, restart the whole cycle from X = 0.
+        If Val(StartPoint.X) < 0 Then
+            TimerMag.Enabled = True
+            TimerSpeed.Enabled = False
+            TimerBack1.Enabled = False
+            TimerTimerBack2.Enabled = False
+            mag2 = 0
+            t = 0
+        End If
+
+        If t < Val(TrackBarMagnitude.Value) Then
+
+
+            StartPoint.X = Val(mag2)
+
+            StartPoint.Y = 0
+            Form1.Location = StartPoint
+            Form1.Width = Form1.Width + Val(TrackBarSpeed.Value)
+
+            Form1.PictureBox1.Width = Form1.PictureBox1.Width + Val(TrackBarSpeed.Value)
+        Else
+            TimerBack1.Enabled = True
+            TimerTimerBack2.Enabled = False
+            mag2 = StartPoint.X
+            t = 0
+        End If
+    End Sub
+
+    Private Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hwnd As Long, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Long) As Long
+
+
+End Class
