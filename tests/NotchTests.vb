@@ -26,6 +26,15 @@ Public Class NotchTests
         target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {EventArgs.Empty})
     End Sub
 
+    ' Ticks whichever swing timer runs, as the clock would, until done holds or 2000 ticks pass.
+    Private Shared Sub TickUntil(done As Func(Of Boolean))
+        Dim timers = {Settings.TimerMag, Settings.TimerSpeed, Settings.TimerBack1, Settings.TimerTimerBack2}
+        For tick = 1 To 2000
+            If done() Then Return
+            Raise(timers.First(Function(timer) timer.Enabled), "OnTick")
+        Next
+    End Sub
+
     Private Class Application
         Inherits My.MyApplication
 
@@ -106,23 +115,14 @@ Public Class NotchTests
         Settings.TrackBarSpeed.Value = 10
         Settings.TrackBarMagnitude.Value = 20
         Raise(Settings.TrackBarMagnitude, "OnScroll")
-        Dim timers = {Settings.TimerMag, Settings.TimerSpeed, Settings.TimerBack1, Settings.TimerTimerBack2}
 
-        ' Ticks whichever timer runs until the swing turns back.
-        Dim ticks = 0
-        Do Until Settings.TimerTimerBack2.Enabled OrElse ticks > 2000
-            Raise(timers.First(Function(timer) timer.Enabled), "OnTick")
-            ticks += 1
-        Loop
+        TickUntil(Function() Settings.TimerTimerBack2.Enabled)
         Assert.True(Settings.TimerTimerBack2.Enabled)
         Assert.True(My.Forms.Form1.Left > SystemInformation.PrimaryMonitorSize.Width)
         ' The bar took the slider's width again; the same tick took the first step of the way back.
         Assert.Equal(177 - 10, My.Forms.Form1.PictureBox1.Width)
 
-        Do Until Settings.TimerMag.Enabled OrElse ticks > 4000
-            Raise(timers.First(Function(timer) timer.Enabled), "OnTick")
-            ticks += 1
-        Loop
+        TickUntil(Function() Settings.TimerMag.Enabled)
         Assert.True(Settings.TimerMag.Enabled)
         Assert.False(Settings.TimerTimerBack2.Enabled)
         Assert.Equal(0, My.Forms.Form1.Left)
