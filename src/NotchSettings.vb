@@ -11,8 +11,9 @@ Public Class NotchSettings
     Private t As Integer
 
     Private Sub NotchSettings_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' TrackBar.Value throws if Form1 is outside 50-320 wide or 20-80 high.
-        TrackBarWidth.Value = Form1.Width
+        ' The swing can leave Form1 outside the width slider's 50-320, so the slider takes the nearest
+        ' value in range. TrackBar.Value throws if Form1 is outside 20-80 high.
+        TrackBarWidth.Value = Math.Min(Math.Max(Form1.Width, TrackBarWidth.Minimum), TrackBarWidth.Maximum)
         TrackBarHeight.Value = Form1.Height
     End Sub
 
@@ -36,7 +37,7 @@ Public Class NotchSettings
         ResizeForm()
     End Sub
 
-    Private Sub Label2_Click(sender As Object, e As EventArgs) Handles Label2.Click
+    Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click
         ShellExecute(0, "open", "https://www.evmevio.com", 1, 1, 0)
     End Sub
 
@@ -53,8 +54,12 @@ Public Class NotchSettings
     Private Sub TrackBarMagnitude_Scroll(sender As Object, e As EventArgs) Handles TrackBarMagnitude.Scroll
         mag = 0
         t = 0
-        ' Zero starts nothing, but it does not stop timers already running.
+        ' Zero starts nothing, but it does not stop timers already running. Any other value restarts
+        ' the swing at TimerMag alone.
         If Val(TrackBarMagnitude.Value) <> 0 Then
+            TimerSpeed.Enabled = False
+            TimerBack1.Enabled = False
+            TimerTimerBack2.Enabled = False
             TimerMag.Enabled = True
         End If
     End Sub
@@ -164,7 +169,7 @@ Public Class NotchSettings
         End If
     End Sub
 
-    Private Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hwnd As Long, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Long) As Long
+    Private Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hwnd As IntPtr, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Integer) As IntPtr
 
 
 End Class

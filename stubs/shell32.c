@@ -9,12 +9,12 @@
 
 extern char **environ;
 
-long ShellExecuteA(long hwnd, const char *operation, const char *file, const char *parameters,
-                   const char *directory, long show)
+void *ShellExecuteA(void *hwnd, const char *operation, const char *file, const char *parameters,
+                    const char *directory, int show)
 {
     pid_t pid;
     char *argv[] = { "xdg-open", (char *)file, NULL };
 
     fprintf(stderr, "ShellExecute: %s %s\n", operation, file);
-    return posix_spawnp(&pid, "xdg-open", NULL, NULL, argv, environ) == 0 ? 33 : 2;
+    return (void *)(long)(posix_spawnp(&pid, "xdg-open", NULL, NULL, argv, environ) == 0 ? 33 : 2);
 }

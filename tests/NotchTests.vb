@@ -66,6 +66,12 @@ Public Class NotchTests
         Assert.True(Settings.Visible)
         Assert.Equal(200, Settings.TrackBarWidth.Value)
         Assert.Equal(40, Settings.TrackBarHeight.Value)
+
+        ' Reopened after the swing left the bar wider than the slider reaches.
+        Settings.Close()
+        My.Forms.Form1.Width = 330
+        Raise(My.Forms.Form1.PictureBox1, "OnClick")
+        Assert.Equal(320, Settings.TrackBarWidth.Value)
     End Sub
 
     <Fact>
@@ -107,6 +113,12 @@ Public Class NotchTests
         Raise(Settings.TimerMag, "OnTick")
         Assert.Equal(180, My.Forms.Form1.Width)
         Assert.Equal(180, My.Forms.Form1.PictureBox1.Width)
+
+        ' Scrolled again while a later timer runs, the swing restarts with one timer only.
+        TickUntil(Function() Settings.TimerSpeed.Enabled)
+        Raise(Settings.TrackBarMagnitude, "OnScroll")
+        Assert.True(Settings.TimerMag.Enabled)
+        Assert.False(Settings.TimerSpeed.Enabled)
     End Sub
 
     <Fact>

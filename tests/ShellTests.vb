@@ -40,7 +40,7 @@ Public Class ShellTests
 
     <Fact>
     Public Sub Site_link_opens_the_site()
-        Dim run = ClickInSettings(Function(settings) settings.Label2)
+        Dim run = ClickInSettings(Function(settings) settings.Label1)
 
         Assert.False(run.Ended)
         Assert.Contains("ShellExecute: open https://www.evmevio.com", run.Errors)
