@@ -37,7 +37,7 @@ Partial Class NotchSettings
         Me.TimerMag = New System.Windows.Forms.Timer(Me.components)
         Me.TimerSpeed = New System.Windows.Forms.Timer(Me.components)
         Me.TimerBack1 = New System.Windows.Forms.Timer(Me.components)
-        Me.TimerTimerBack2 = New System.Windows.Forms.Timer(Me.components)
+        Me.TimerBack2 = New System.Windows.Forms.Timer(Me.components)
         CType(Me.TrackBarHeight, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TrackBarWidth, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TrackBarMagnitude, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -152,9 +152,9 @@ Partial Class NotchSettings
         '
         Me.TimerBack1.Interval = 10
         '
-        'TimerTimerBack2
+        'TimerBack2
         '
-        Me.TimerTimerBack2.Interval = 10
+        Me.TimerBack2.Interval = 10
         '
         'NotchSettings
         '
@@ -198,5 +198,5 @@ Partial Class NotchSettings
     Friend WithEvents TimerMag As Timer
     Friend WithEvents TimerSpeed As Timer
     Friend WithEvents TimerBack1 As Timer
-    Friend WithEvents TimerTimerBack2 As Timer
+    Friend WithEvents TimerBack2 As Timer
 End Class

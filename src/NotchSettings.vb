@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Four timers hand control to one another: TimerMag and TimerSpeed swing Form1 right, then
-''' TimerTimerBack2 and TimerBack1 swing it back left.
+''' TimerBack2 and TimerBack1 swing it back left.
 ''' </summary>
 Public Class NotchSettings
 
@@ -59,7 +59,7 @@ Public Class NotchSettings
         If Val(TrackBarMagnitude.Value) <> 0 Then
             TimerSpeed.Enabled = False
             TimerBack1.Enabled = False
-            TimerTimerBack2.Enabled = False
+            TimerBack2.Enabled = False
             TimerMag.Enabled = True
         End If
     End Sub
@@ -91,7 +91,7 @@ Public Class NotchSettings
             TimerSpeed.Enabled = False
             TimerMag.Enabled = False
             mag2 = StartPoint.X
-            TimerTimerBack2.Enabled = True
+            TimerBack2.Enabled = True
             t = 0
             Form1.Width = Val(TrackBarWidth.Value)
             Form1.PictureBox1.Width = Val(TrackBarWidth.Value)
@@ -129,13 +129,13 @@ Public Class NotchSettings
             Form1.PictureBox1.Width = Form1.PictureBox1.Width - Val(TrackBarSpeed.Value)
         Else
             TimerBack1.Enabled = False
-            TimerTimerBack2.Enabled = True
+            TimerBack2.Enabled = True
             t = 0
 
         End If
     End Sub
 
-    Private Sub TimerTimerBack2_Tick(sender As Object, e As EventArgs) Handles TimerTimerBack2.Tick
+    Private Sub TimerBack2_Tick(sender As Object, e As EventArgs) Handles TimerBack2.Tick
         mag2 = mag2 - Val(TrackBarSpeed.Value)
 
         t = t + 1
@@ -146,7 +146,7 @@ Public Class NotchSettings
             TimerMag.Enabled = True
             TimerSpeed.Enabled = False
             TimerBack1.Enabled = False
-            TimerTimerBack2.Enabled = False
+            TimerBack2.Enabled = False
             mag2 = 0
             t = 0
         End If
@@ -163,7 +163,7 @@ Public Class NotchSettings
             Form1.PictureBox1.Width = Form1.PictureBox1.Width + Val(TrackBarSpeed.Value)
         Else
             TimerBack1.Enabled = True
-            TimerTimerBack2.Enabled = False
+            TimerBack2.Enabled = False
             mag2 = StartPoint.X
             t = 0
         End If

@@ -28,7 +28,7 @@ Public Class NotchTests
 
     ' Ticks whichever swing timer runs, as the clock would, until done holds or 2000 ticks pass.
     Private Shared Sub TickUntil(done As Func(Of Boolean))
-        Dim timers = {Settings.TimerMag, Settings.TimerSpeed, Settings.TimerBack1, Settings.TimerTimerBack2}
+        Dim timers = {Settings.TimerMag, Settings.TimerSpeed, Settings.TimerBack1, Settings.TimerBack2}
         For tick = 1 To 2000
             If done() Then Return
             Raise(timers.First(Function(timer) timer.Enabled), "OnTick")
@@ -128,15 +128,15 @@ Public Class NotchTests
         Settings.TrackBarMagnitude.Value = 20
         Raise(Settings.TrackBarMagnitude, "OnScroll")
 
-        TickUntil(Function() Settings.TimerTimerBack2.Enabled)
-        Assert.True(Settings.TimerTimerBack2.Enabled)
+        TickUntil(Function() Settings.TimerBack2.Enabled)
+        Assert.True(Settings.TimerBack2.Enabled)
         Assert.True(My.Forms.Form1.Left > SystemInformation.PrimaryMonitorSize.Width)
         ' The bar took the slider's width again; the same tick took the first step of the way back.
         Assert.Equal(177 - 10, My.Forms.Form1.PictureBox1.Width)
 
         TickUntil(Function() Settings.TimerMag.Enabled)
         Assert.True(Settings.TimerMag.Enabled)
-        Assert.False(Settings.TimerTimerBack2.Enabled)
+        Assert.False(Settings.TimerBack2.Enabled)
         Assert.Equal(0, My.Forms.Form1.Left)
     End Sub
 
