@@ -6,9 +6,9 @@ Public Class NotchSettings
 
 
     Private mag As Integer
-    Private mag2 As Integer
-    Private StartPoint As New Point
-    Private t As Integer
+    Private swingX As Integer
+    Private swingLocation As New Point
+    Private ticks As Integer
 
     Private Sub NotchSettings_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The swing can leave Form1 outside the width slider's 50-320, so the slider takes the nearest
@@ -53,7 +53,7 @@ Public Class NotchSettings
 
     Private Sub TrackBarMagnitude_Scroll(sender As Object, e As EventArgs) Handles TrackBarMagnitude.Scroll
         mag = 0
-        t = 0
+        ticks = 0
         ' Zero starts nothing, but it does not stop timers already running. Any other value restarts
         ' the swing at TimerMag alone.
         If Val(TrackBarMagnitude.Value) <> 0 Then
@@ -68,61 +68,61 @@ Public Class NotchSettings
 
         ' Widens the bar by Speed pixels per tick for Magnitude ticks. Speed 3 with magnitude 10
         ' adds 30 px over about 100 ms.
-        If t < Val(TrackBarMagnitude.Value) Then
+        If ticks < Val(TrackBarMagnitude.Value) Then
 
-            t = t + 1
+            ticks = ticks + 1
             Form1.Width = Form1.Width + Val(TrackBarSpeed.Value)
             Form1.PictureBox1.Width = Form1.PictureBox1.Width + Val(TrackBarSpeed.Value)
         Else
             TimerMag.Enabled = False
             TimerSpeed.Enabled = True
-            t = 0
+            ticks = 0
         End If
     End Sub
 
     Private Sub TimerSpeed_Tick(sender As Object, e As EventArgs) Handles TimerSpeed.Tick
 
-        mag2 = mag2 + Val(TrackBarSpeed.Value)
-        t = t + 1
+        swingX = swingX + Val(TrackBarSpeed.Value)
+        ticks = ticks + 1
         ' Once past the primary monitor's right edge, restore the slider width and start moving
         ' left.
-        If StartPoint.X > SystemInformation.PrimaryMonitorSize.Width Then
+        If swingLocation.X > SystemInformation.PrimaryMonitorSize.Width Then
 
             TimerSpeed.Enabled = False
             TimerMag.Enabled = False
-            mag2 = StartPoint.X
+            swingX = swingLocation.X
             TimerBack2.Enabled = True
-            t = 0
+            ticks = 0
             Form1.Width = Val(TrackBarWidth.Value)
             Form1.PictureBox1.Width = Val(TrackBarWidth.Value)
 
         End If
 
 
-        If t < Val(TrackBarMagnitude.Value) Then
+        If ticks < Val(TrackBarMagnitude.Value) Then
 
             Form1.Width = Form1.Width - Val(TrackBarSpeed.Value) * 1.01
             Form1.PictureBox1.Width = Form1.PictureBox1.Width - Val(TrackBarSpeed.Value)
 
-            StartPoint.X = Val(mag2)
+            swingLocation.X = Val(swingX)
 
-            StartPoint.Y = 0
-            Form1.Location = StartPoint
+            swingLocation.Y = 0
+            Form1.Location = swingLocation
 
         Else
             TimerMag.Enabled = True
             TimerSpeed.Enabled = False
-            mag2 = StartPoint.X
-            t = 0
+            swingX = swingLocation.X
+            ticks = 0
 
         End If
     End Sub
 
     Private Sub TimerBack1_Tick(sender As Object, e As EventArgs) Handles TimerBack1.Tick
 
-        If t < Val(TrackBarMagnitude.Value) Then
+        If ticks < Val(TrackBarMagnitude.Value) Then
 
-            t = t + 1
+            ticks = ticks + 1
 
             Form1.Width = Form1.Width - Val(TrackBarSpeed.Value)
 
@@ -130,42 +130,42 @@ Public Class NotchSettings
         Else
             TimerBack1.Enabled = False
             TimerBack2.Enabled = True
-            t = 0
+            ticks = 0
 
         End If
     End Sub
 
     Private Sub TimerBack2_Tick(sender As Object, e As EventArgs) Handles TimerBack2.Tick
-        mag2 = mag2 - Val(TrackBarSpeed.Value)
+        swingX = swingX - Val(TrackBarSpeed.Value)
 
-        t = t + 1
+        ticks = ticks + 1
 
 
         ' Once left of the screen, restart the whole cycle from X = 0.
-        If Val(StartPoint.X) < 0 Then
+        If Val(swingLocation.X) < 0 Then
             TimerMag.Enabled = True
             TimerSpeed.Enabled = False
             TimerBack1.Enabled = False
             TimerBack2.Enabled = False
-            mag2 = 0
-            t = 0
+            swingX = 0
+            ticks = 0
         End If
 
-        If t < Val(TrackBarMagnitude.Value) Then
+        If ticks < Val(TrackBarMagnitude.Value) Then
 
 
-            StartPoint.X = Val(mag2)
+            swingLocation.X = Val(swingX)
 
-            StartPoint.Y = 0
-            Form1.Location = StartPoint
+            swingLocation.Y = 0
+            Form1.Location = swingLocation
             Form1.Width = Form1.Width + Val(TrackBarSpeed.Value)
 
             Form1.PictureBox1.Width = Form1.PictureBox1.Width + Val(TrackBarSpeed.Value)
         Else
             TimerBack1.Enabled = True
             TimerBack2.Enabled = False
-            mag2 = StartPoint.X
-            t = 0
+            swingX = swingLocation.X
+            ticks = 0
         End If
     End Sub
 
