@@ -26,14 +26,14 @@ Public Class NotchSettings
     Private Sub TrackBarWidth_Scroll_1(sender As Object, e As EventArgs) Handles TrackBarWidth.Scroll
         ' Form and picture get the same width so the image fills the bar; then the bar is
         ' recentred.
-        Form1.Width = Val(TrackBarWidth.Value)
-        Form1.PictureBox1.Width = Val(TrackBarWidth.Value)
+        Form1.Width = TrackBarWidth.Value
+        Form1.PictureBox1.Width = TrackBarWidth.Value
         ResizeForm()
     End Sub
 
     Private Sub TrackBarHeight_Scroll_1(sender As Object, e As EventArgs) Handles TrackBarHeight.Scroll
-        Form1.Height = Val(TrackBarHeight.Value)
-        Form1.PictureBox1.Height = Val(TrackBarHeight.Value)
+        Form1.Height = TrackBarHeight.Value
+        Form1.PictureBox1.Height = TrackBarHeight.Value
         ResizeForm()
     End Sub
 
@@ -56,7 +56,7 @@ Public Class NotchSettings
         ticks = 0
         ' Zero starts nothing, but it does not stop timers already running. Any other value restarts
         ' the swing at TimerMag alone.
-        If Val(TrackBarMagnitude.Value) <> 0 Then
+        If TrackBarMagnitude.Value <> 0 Then
             TimerSpeed.Enabled = False
             TimerBack1.Enabled = False
             TimerBack2.Enabled = False
@@ -68,11 +68,11 @@ Public Class NotchSettings
 
         ' Widens the bar by Speed pixels per tick for Magnitude ticks. Speed 3 with magnitude 10
         ' adds 30 px over about 100 ms.
-        If ticks < Val(TrackBarMagnitude.Value) Then
+        If ticks < TrackBarMagnitude.Value Then
 
             ticks = ticks + 1
-            Form1.Width = Form1.Width + Val(TrackBarSpeed.Value)
-            Form1.PictureBox1.Width = Form1.PictureBox1.Width + Val(TrackBarSpeed.Value)
+            Form1.Width = Form1.Width + TrackBarSpeed.Value
+            Form1.PictureBox1.Width = Form1.PictureBox1.Width + TrackBarSpeed.Value
         Else
             TimerMag.Enabled = False
             TimerSpeed.Enabled = True
@@ -82,7 +82,7 @@ Public Class NotchSettings
 
     Private Sub TimerSpeed_Tick(sender As Object, e As EventArgs) Handles TimerSpeed.Tick
 
-        swingX = swingX + Val(TrackBarSpeed.Value)
+        swingX = swingX + TrackBarSpeed.Value
         ticks = ticks + 1
         ' Once past the primary monitor's right edge, restore the slider width and start moving
         ' left.
@@ -93,18 +93,18 @@ Public Class NotchSettings
             swingX = swingLocation.X
             TimerBack2.Enabled = True
             ticks = 0
-            Form1.Width = Val(TrackBarWidth.Value)
-            Form1.PictureBox1.Width = Val(TrackBarWidth.Value)
+            Form1.Width = TrackBarWidth.Value
+            Form1.PictureBox1.Width = TrackBarWidth.Value
 
         End If
 
 
-        If ticks < Val(TrackBarMagnitude.Value) Then
+        If ticks < TrackBarMagnitude.Value Then
 
-            Form1.Width = Form1.Width - Val(TrackBarSpeed.Value) * 1.01
-            Form1.PictureBox1.Width = Form1.PictureBox1.Width - Val(TrackBarSpeed.Value)
+            Form1.Width = Form1.Width - TrackBarSpeed.Value * 1.01
+            Form1.PictureBox1.Width = Form1.PictureBox1.Width - TrackBarSpeed.Value
 
-            swingLocation.X = Val(swingX)
+            swingLocation.X = swingX
 
             swingLocation.Y = 0
             Form1.Location = swingLocation
@@ -120,13 +120,13 @@ Public Class NotchSettings
 
     Private Sub TimerBack1_Tick(sender As Object, e As EventArgs) Handles TimerBack1.Tick
 
-        If ticks < Val(TrackBarMagnitude.Value) Then
+        If ticks < TrackBarMagnitude.Value Then
 
             ticks = ticks + 1
 
-            Form1.Width = Form1.Width - Val(TrackBarSpeed.Value)
+            Form1.Width = Form1.Width - TrackBarSpeed.Value
 
-            Form1.PictureBox1.Width = Form1.PictureBox1.Width - Val(TrackBarSpeed.Value)
+            Form1.PictureBox1.Width = Form1.PictureBox1.Width - TrackBarSpeed.Value
         Else
             TimerBack1.Enabled = False
             TimerBack2.Enabled = True
@@ -136,13 +136,13 @@ Public Class NotchSettings
     End Sub
 
     Private Sub TimerBack2_Tick(sender As Object, e As EventArgs) Handles TimerBack2.Tick
-        swingX = swingX - Val(TrackBarSpeed.Value)
+        swingX = swingX - TrackBarSpeed.Value
 
         ticks = ticks + 1
 
 
         ' Once left of the screen, restart the whole cycle from X = 0.
-        If Val(swingLocation.X) < 0 Then
+        If swingLocation.X < 0 Then
             TimerMag.Enabled = True
             TimerSpeed.Enabled = False
             TimerBack1.Enabled = False
@@ -151,16 +151,16 @@ Public Class NotchSettings
             ticks = 0
         End If
 
-        If ticks < Val(TrackBarMagnitude.Value) Then
+        If ticks < TrackBarMagnitude.Value Then
 
 
-            swingLocation.X = Val(swingX)
+            swingLocation.X = swingX
 
             swingLocation.Y = 0
             Form1.Location = swingLocation
-            Form1.Width = Form1.Width + Val(TrackBarSpeed.Value)
+            Form1.Width = Form1.Width + TrackBarSpeed.Value
 
-            Form1.PictureBox1.Width = Form1.PictureBox1.Width + Val(TrackBarSpeed.Value)
+            Form1.PictureBox1.Width = Form1.PictureBox1.Width + TrackBarSpeed.Value
         Else
             TimerBack1.Enabled = True
             TimerBack2.Enabled = False
