@@ -23,25 +23,25 @@ Public Class NotchSettings
         End
     End Sub
 
-    Private Sub TrackBarWidth_Scroll_1(sender As Object, e As EventArgs) Handles TrackBarWidth.Scroll
+    Private Sub TrackBarWidth_Scroll(sender As Object, e As EventArgs) Handles TrackBarWidth.Scroll
         ' Form and picture get the same width so the image fills the bar; then the bar is
         ' recentred.
         Form1.Width = TrackBarWidth.Value
         Form1.PictureBox1.Width = TrackBarWidth.Value
-        ResizeForm()
+        CenterForm()
     End Sub
 
-    Private Sub TrackBarHeight_Scroll_1(sender As Object, e As EventArgs) Handles TrackBarHeight.Scroll
+    Private Sub TrackBarHeight_Scroll(sender As Object, e As EventArgs) Handles TrackBarHeight.Scroll
         Form1.Height = TrackBarHeight.Value
         Form1.PictureBox1.Height = TrackBarHeight.Value
-        ResizeForm()
+        CenterForm()
     End Sub
 
     Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click
         ShellExecute(0, "open", "https://www.evmevio.com", 1, 1, 0)
     End Sub
 
-    Private Function ResizeForm()
+    Private Sub CenterForm()
 
         Dim centerPoint As Point
         ' Centres on the primary monitor only. For example, 1920 wide with a 177 bar gives 960 -
@@ -49,7 +49,7 @@ Public Class NotchSettings
         centerPoint.X = SystemInformation.PrimaryMonitorSize.Width / 2 - Form1.Width / 2
         centerPoint.Y = 0
         Form1.Location = centerPoint
-    End Function
+    End Sub
 
     Private Sub TrackBarMagnitude_Scroll(sender As Object, e As EventArgs) Handles TrackBarMagnitude.Scroll
         mag = 0
