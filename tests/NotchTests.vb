@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 1-5 through the program's own default instances, as a click, a scroll or the clock
+''' The notch and its settings window through the program's own default instances, as a click, a scroll or the clock
 ''' would drive them.
 ''' </summary>
 Public Class NotchTests

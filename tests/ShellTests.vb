@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 6 and 7 in the built program, started as a user starts it and clicked through xdotool;
+''' The close button and the site link in the built program, started as a user starts it and clicked through xdotool;
 ''' the shell32 stand-in tells on standard error what the shell was asked to open.
 ''' </summary>
 Public Class ShellTests
